@@ -6,7 +6,7 @@ Option Explicit On
 Partial Public Class Images
     
     ''' <summary>
-    '''  Looks up a localized resource of type System.Object.
+    '''  Looks up a localized resource of type DevExpress.Utils.Svg.SvgImage.
     ''' </summary>
     Public Shared ReadOnly Property Tbsdp2pSvg() As DevExpress.Utils.Svg.SvgImage
         Get
@@ -15,7 +15,7 @@ Partial Public Class Images
     End Property
     
     ''' <summary>
-    '''  Looks up a localized resource of type System.Object.
+    '''  Looks up a localized resource of type DevExpress.Utils.Svg.SvgImage.
     ''' </summary>
     Public Shared ReadOnly Property TeamViewerSvg() As DevExpress.Utils.Svg.SvgImage
         Get
@@ -69,7 +69,7 @@ Partial Public Class Images
     End Property
     
     ''' <summary>
-    '''  Looks up a localized resource of type System.Object.
+    '''  Looks up a localized resource of type DevExpress.Utils.Svg.SvgImage.
     ''' </summary>
     Public Shared ReadOnly Property ElteraLogoSvg() As DevExpress.Utils.Svg.SvgImage
         Get
@@ -330,7 +330,7 @@ Partial Public Class Images
     End Property
     
     ''' <summary>
-    '''  Looks up a localized resource of type System.Object.
+    '''  Looks up a localized resource of type DevExpress.Utils.Svg.SvgImage.
     ''' </summary>
     Public Shared ReadOnly Property UICustomisationSvg() As DevExpress.Utils.Svg.SvgImage
         Get
@@ -375,7 +375,7 @@ Partial Public Class Images
     End Property
     
     ''' <summary>
-    '''  Looks up a localized resource of type System.Object.
+    '''  Looks up a localized resource of type DevExpress.Utils.Svg.SvgImage.
     ''' </summary>
     Public Shared ReadOnly Property UnapproveSvg() As DevExpress.Utils.Svg.SvgImage
         Get
@@ -492,7 +492,7 @@ Partial Public Class Images
     End Property
     
     ''' <summary>
-    '''  Looks up a localized resource of type System.Object.
+    '''  Looks up a localized resource of type DevExpress.Utils.Svg.SvgImage.
     ''' </summary>
     Public Shared ReadOnly Property UnlockSvg() As DevExpress.Utils.Svg.SvgImage
         Get
@@ -609,7 +609,7 @@ Partial Public Class Images
     End Property
     
     ''' <summary>
-    '''  Looks up a localized resource of type System.Object.
+    '''  Looks up a localized resource of type DevExpress.Utils.Svg.SvgImage.
     ''' </summary>
     Public Shared ReadOnly Property UserHardwareSvg() As DevExpress.Utils.Svg.SvgImage
         Get
@@ -798,7 +798,7 @@ Partial Public Class Images
     End Property
     
     ''' <summary>
-    '''  Looks up a localized resource of type System.Object.
+    '''  Looks up a localized resource of type DevExpress.Utils.Svg.SvgImage.
     ''' </summary>
     Public Shared ReadOnly Property UserSvg() As DevExpress.Utils.Svg.SvgImage
         Get
@@ -807,7 +807,7 @@ Partial Public Class Images
     End Property
     
     ''' <summary>
-    '''  Looks up a localized resource of type System.Object.
+    '''  Looks up a localized resource of type DevExpress.Utils.Svg.SvgImage.
     ''' </summary>
     Public Shared ReadOnly Property VendorServiceQualificationSvg() As DevExpress.Utils.Svg.SvgImage
         Get
@@ -816,7 +816,7 @@ Partial Public Class Images
     End Property
     
     ''' <summary>
-    '''  Looks up a localized resource of type System.Object.
+    '''  Looks up a localized resource of type DevExpress.Utils.Svg.SvgImage.
     ''' </summary>
     Public Shared ReadOnly Property VendorServiceSvg() As DevExpress.Utils.Svg.SvgImage
         Get
@@ -861,7 +861,7 @@ Partial Public Class Images
     End Property
     
     ''' <summary>
-    '''  Looks up a localized resource of type System.Object.
+    '''  Looks up a localized resource of type DevExpress.Utils.Svg.SvgImage.
     ''' </summary>
     Public Shared ReadOnly Property WarningSvg() As DevExpress.Utils.Svg.SvgImage
         Get
